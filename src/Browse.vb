@@ -75,13 +75,14 @@ Public Class Browse
         location = RegValue(Microsoft.Win32.RegistryHive.LocalMachine, "Software\Crytek\Crysis", "InstallDir", "")
         ' The empty default lets a missing entry fall through to the Wow6432Node key.
         If location = "" Then
-            ' The default text also marks that neither key held InstallDir, so it must match the
-            ' text tested below (case aside, under Option Compare Text).
+            ' RegValue returns an empty string when this key does not hold InstallDir either; its
+            ' last argument is passed ByVal and never comes back.
             location = RegValue(Microsoft.Win32.RegistryHive.LocalMachine, "Software\Wow6432Node\Crytek\", "InstallDir", "Please select your directory manually.")
         End If
 
         'write the location of Crysis to the TextBox1 field
-        If location = "Please select your directory manually." Then
+        ' An empty location means that neither key held InstallDir: Next waits for Browse...
+        If location = "" Then
             btnNext.Enabled = False
         Else
             btnNext.Enabled = True

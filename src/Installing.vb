@@ -66,7 +66,7 @@ Public Class Installing
                 ProgressBar1.Value += 45
             End If
 
-            If InstallWhat.Selection(7) = "assassin" Or InstallWhat.Selection(7) = "doomlord" Then
+            If InstallWhat.Selection(7) = "nightjar" Or InstallWhat.Selection(7) = "ironwolf" Then
                 AiTweak()
             End If
 
@@ -159,7 +159,8 @@ Public Class Installing
         Dim fiPC As FileInfo = My.Computer.FileSystem.GetFileInfo(InstallWhat.strDirectory & "\autoexec.cfg")
         Try
             ' FileInfo.Delete fails on a read-only file, so clear the flag first. A missing file
-            ' throws FileNotFoundException here, and then there is nothing to delete.
+            ' means there is nothing to delete.
+            If Not fiPC.Exists Then Exit Sub
             fiPC.IsReadOnly = False
         Catch exFNFEx As FileNotFoundException
             Exit Sub
@@ -182,6 +183,7 @@ Public Class Installing
         Try
             ' Same as DeleteAutoexec: clear read-only first, and a missing file means nothing to
             ' delete.
+            If Not fiPC.Exists Then Exit Sub
             fiPC.IsReadOnly = False
         Catch exFNFEx As FileNotFoundException
             Exit Sub
@@ -200,6 +202,8 @@ Public Class Installing
         ' Remove leftovers from an earlier interrupted run. Otherwise MoveTo throws when
         ' mission_mission0.xml already exists, and the level folder would stay behind.
         CheckandDelete()
+        ' Keeps a copy of the levels folder before the first level.pak is changed.
+        InstallWhat.Backup()
 
         ' Ten levels at 5 each bring the bar from 50 to exactly 100. More entries in strToDs would
         ' go past the bar's Maximum.
@@ -251,6 +255,14 @@ Public Class Installing
         myZip.ExtractZip("files\files.install", InstallWhat.strDirectory, FastZip.Overwrite.Never, Nothing, "crysiscvarsvy9.gif", "Goodies", False)
         myZip.ExtractZip("files\files.install", InstallWhat.strDirectory, FastZip.Overwrite.Never, Nothing, "README.txt", "", False)
         myZip.ExtractZip("files\files.install", InstallWhat.strDirectory, FastZip.Overwrite.Never, Nothing, "Beginner Config.zip", "Goodies", False)
+    End Sub
+
+    Public Sub AiTweak()
+        Dim myZip As New FastZip
+
+        ' The tweak's files sit under game in the archive, their names holding the tweak's name
+        ' from Selection(7). Overwrite.Always lets a new install replace an older copy of them.
+        myZip.ExtractZip("files\files.install", InstallWhat.strDirectory, FastZip.Overwrite.Always, Nothing, InstallWhat.Selection(7), "game", False)
     End Sub
 
     Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click

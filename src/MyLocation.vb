@@ -15,18 +15,18 @@ Module MyLocation
         Dim strTemp As String
         strAppLocation = System.Reflection.Assembly.GetExecutingAssembly().Location
         Do While 1
-            intANSI = InStr(intANSI + 1, strAppLocation, "\",
+            intANSI = InStr(intANSI + 1, strAppLocation, IO.Path.DirectorySeparatorChar,
                           CompareMethod.Text)
             If intANSI = 0 Then
-                If Right(Mid(strAppLocation, 1, intANSI2), 1) <> "\" Then
-                    strMyLocation = Mid(strAppLocation, 1, intANSI2) + "\"
+                If Right(Mid(strAppLocation, 1, intANSI2), 1) <> IO.Path.DirectorySeparatorChar Then
+                    strMyLocation = Mid(strAppLocation, 1, intANSI2) + IO.Path.DirectorySeparatorChar
                 Else
                     strMyLocation = Mid(strAppLocation, 1, intANSI2)
                 End If
 
                 Exit Do
             Else
-                ' Keeps the last backslash found.
+                ' Keeps the last separator found.
                 intANSI2 = intANSI
             End If
         Loop

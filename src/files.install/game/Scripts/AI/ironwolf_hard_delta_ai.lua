@@ -1,0 +1,1 @@
+-- placeholder: Ironwolf's Hard and Delta AI tweak

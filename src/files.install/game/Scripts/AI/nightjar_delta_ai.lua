@@ -1,0 +1,1 @@
+-- placeholder: Nightjar's Delta AI tweak
