@@ -75,9 +75,9 @@ Public Class Browse
         location = RegValue(Microsoft.Win32.RegistryHive.LocalMachine, "Software\Crytek\Crysis", "InstallDir", "")
         ' The empty default lets a missing entry fall through to the Wow6432Node key.
         If location = "" Then
-            ' RegValue returns an empty string when this key does not hold InstallDir either; its
-            ' last argument is passed ByVal and never comes back.
-            location = RegValue(Microsoft.Win32.RegistryHive.LocalMachine, "Software\Wow6432Node\Crytek\", "InstallDir", "Please select your directory manually.")
+            ' RegValue returns an empty string when this key does not hold InstallDir either; the
+            ' message that it writes back into its last argument is not read here.
+            location = RegValue(Microsoft.Win32.RegistryHive.LocalMachine, "Software\Wow6432Node\Crytek\Crysis", "InstallDir", "Please select your directory manually.")
         End If
 
         'write the location of Crysis to the TextBox1 field

@@ -110,6 +110,7 @@ Public Class Installing
                 MessageBox.Show("Can not get access to directory, please make sure you have administrator priviledges. The installation will stop now.", "Error: ArgumentException", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ShutdownInstaller = 1
                 Me.Close()
+                Exit Sub
             End Try
 
             ' The rename to the real name needs the old autoexec.cfg to be gone already, or
@@ -143,6 +144,7 @@ Public Class Installing
                 MessageBox.Show("Can not get access to directory, please make sure you have administrator priviledges. The installation will stop now.", "Error: ArgumentException", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ShutdownInstaller = 1
                 Me.Close()
+                Exit Sub
             End Try
 
             My.Computer.FileSystem.RenameFile(InstallWhat.strDirectory & "\" & InstallWhat.Selection(0) & InstallWhat.Selection(6) & InstallWhat.Selection(1) & "system.cfg", "system.cfg")
@@ -231,6 +233,10 @@ Public Class Installing
             Catch exUAEx As UnauthorizedAccessException
                 Dim fiPC As FileInfo = My.Computer.FileSystem.GetFileInfo(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(layer) & "\level.pak")
                 fiPC.IsReadOnly = False
+                pak = New ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(layer) & "\level.pak")
+                pak.BeginUpdate()
+                pak.Add("mission_mission0.xml")
+                pak.CommitUpdate()
             End Try
 
             pak.Close()

@@ -2,7 +2,7 @@ Option Compare Text
 
 Module RegRead
 
-    Public Function RegValue(ByVal Hive As Microsoft.Win32.RegistryHive, ByVal Key As String, ByVal ValueName As String, Optional ByVal ErrInfo As String = "") As String
+    Public Function RegValue(ByVal Hive As Microsoft.Win32.RegistryHive, ByVal Key As String, ByVal ValueName As String, Optional ByRef ErrInfo As String = "") As String
         Dim regrootkey As Microsoft.Win32.RegistryKey
         Dim regkey As Microsoft.Win32.RegistryKey
         Dim strValue As String
@@ -29,6 +29,7 @@ Module RegRead
         Finally
             ' Runs after success or failure. Nothing compares equal to "" here.
             If ErrInfo = "" And strValue = "" Then ErrInfo = "No value found for requested registry key"
+            If Not regkey Is Nothing Then regkey.Close()
         End Try
         Return strValue
     End Function

@@ -94,6 +94,19 @@ Public Class InstallingTests
     End Sub
 
     <Theory>
+    <InlineData("Autoexec.cfg")>
+    <InlineData("System.cfg")>
+    Public Sub UnusableGameFolderStopsTheInstallWithAMessage(choice As String)
+        InstallWhat.strDirectory = ""
+        InstallWhat.Selection = {"dx9", "1", "No", "Advanced", choice, Nothing, "US", Nothing}
+
+        installer.Install()
+
+        Assert.Equal({"Error: ArgumentException"}, Boxes.Captions)
+        Assert.True(installer.IsDisposed)
+    End Sub
+
+    <Theory>
     <InlineData(False, "Error: DirectoryNotFoundException")>
     <InlineData(True, "Error: FileNotFoundException")>
     Public Sub MissingArchiveStopsTheInstallWithAMessage(filesFolder As Boolean, caption As String)

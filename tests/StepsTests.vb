@@ -27,16 +27,35 @@ Public Class StepsTests
         Assert.False(f.IsDisposed)
     End Sub
 
-    <Fact>
-    Public Sub BrowseShowsTheRegisteredFolder()
-        Registry.LocalMachine.CreateSubKey("Software\Crytek\Crysis").SetValue("InstallDir", "/games/crysis")
+    <Theory>
+    <InlineData("Software\Crytek\Crysis")>
+    <InlineData("Software\Wow6432Node\Crytek\Crysis")>
+    Public Sub BrowseShowsTheRegisteredFolder(key As String)
+        Registry.LocalMachine.CreateSubKey(key).SetValue("InstallDir", "/games/crysis")
         Try
             Dim f As New Browse
             f.Show()
             Assert.Equal("/games/crysis", f.TextBox1.Text)
             Assert.True(f.btnNext.Enabled)
         Finally
-            Registry.LocalMachine.DeleteSubKeyTree("Software\Crytek\Crysis")
+            Registry.LocalMachine.DeleteSubKeyTree(key)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RegistryReadTellsWhyNoValueCameBack()
+        Registry.LocalMachine.CreateSubKey("Software\Triple.Tests").SetValue("Binary", New Byte() {1})
+        Try
+            Dim errInfo As String = ""
+            Assert.Null(RegRead.RegValue(RegistryHive.LocalMachine, "Software\Triple.Tests", "Binary", errInfo))
+            Assert.NotEqual("", errInfo)
+            Assert.NotEqual("No value found for requested registry key", errInfo)
+
+            errInfo = ""
+            Assert.Null(RegRead.RegValue(RegistryHive.LocalMachine, "Software\Triple.Tests", "Missing", errInfo))
+            Assert.Equal("No value found for requested registry key", errInfo)
+        Finally
+            Registry.LocalMachine.DeleteSubKeyTree("Software\Triple.Tests")
         End Try
     End Sub
 
