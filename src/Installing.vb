@@ -233,7 +233,7 @@ Public Class Installing
             Catch exUAEx As UnauthorizedAccessException
                 Dim fiPC As FileInfo = My.Computer.FileSystem.GetFileInfo(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(layer) & "\level.pak")
                 fiPC.IsReadOnly = False
-                pak = New ZipFile(InstallWhat.strDirectory & "\game\levels\" & InstallWhat.strToDs(layer) & "\level.pak")
+                pak = New ZipFile(fiPC.FullName)
                 pak.BeginUpdate()
                 pak.Add("mission_mission0.xml")
                 pak.CommitUpdate()
