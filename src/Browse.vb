@@ -4,8 +4,8 @@ Imports Triple.RegRead
 
 Public Class Browse
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim theBrowbDialog As New FolderBrowserDialog
-        With theBrowbDialog
+        Dim theBrowseDialog As New FolderBrowserDialog
+        With theBrowseDialog
             .RootFolder = Environment.SpecialFolder.Desktop
             .SelectedPath = "c:\"
             .Description = "Select the Crysis directory"

@@ -75,9 +75,9 @@ Public Class LoC
     End Sub
 
     ''' <summary>
-    ''' Handles MouseEnter. The text stays until the pointer enters the form itself.
+    ''' The text stays until the pointer enters the form itself.
     ''' </summary>
-    Private Sub Low_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter, UltraHigh.MouseEnter
+    Private Sub Low_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter, UltraHigh.MouseEnter
         If sender Is Low Then
             Information.Text = "CPU: " & vbCrLf & "Dual core processor" & vbCrLf & vbCrLf & "Graphics: " & vbCrLf & "ATI 1x00, 2x00, 3x00 & 4x00, NV 7x00," & vbCrLf & " 8x00, 9x00 & 2x0 with equal " & vbCrLf & "performance is acceptable" & vbCrLf & vbCrLf & "RAM: " & vbCrLf & "1GB and up"
         ElseIf sender Is LowToMedium Then
