@@ -30,7 +30,6 @@ Module InstallWhat
     ''' </summary>
     Public Sub Backup()
         Dim strZip As String = "Crysis-Level-Folder-Backup.zip"
-        Dim levels As New System.IO.DirectoryInfo(strDirectory + "\game\levels")
         Dim levelszip As New System.IO.FileInfo(MyLocation.strMyLocation + strZip)
 
         Dim fz As New Zip.FastZip

@@ -9,25 +9,24 @@ Module MyLocation
     ''' "C:\Inst\Triple.exe" gives "C:\Inst\". The result lives only in strMyLocation.
     ''' </summary>
     Public Function GetAppPath() As String
-        Dim intANSI As Integer = 0
-        Dim intANSI2 As Integer
+        Dim intSeparator As Integer = 0
+        Dim intLastSeparator As Integer
         Dim strAppLocation As String
-        Dim strTemp As String
         strAppLocation = System.Reflection.Assembly.GetExecutingAssembly().Location
         Do While 1
-            intANSI = InStr(intANSI + 1, strAppLocation, IO.Path.DirectorySeparatorChar,
+            intSeparator = InStr(intSeparator + 1, strAppLocation, IO.Path.DirectorySeparatorChar,
                           CompareMethod.Text)
-            If intANSI = 0 Then
-                If Right(Mid(strAppLocation, 1, intANSI2), 1) <> IO.Path.DirectorySeparatorChar Then
-                    strMyLocation = Mid(strAppLocation, 1, intANSI2) + IO.Path.DirectorySeparatorChar
+            If intSeparator = 0 Then
+                If Right(Mid(strAppLocation, 1, intLastSeparator), 1) <> IO.Path.DirectorySeparatorChar Then
+                    strMyLocation = Mid(strAppLocation, 1, intLastSeparator) + IO.Path.DirectorySeparatorChar
                 Else
-                    strMyLocation = Mid(strAppLocation, 1, intANSI2)
+                    strMyLocation = Mid(strAppLocation, 1, intLastSeparator)
                 End If
 
                 Exit Do
             Else
                 ' Keeps the last separator found.
-                intANSI2 = intANSI
+                intLastSeparator = intSeparator
             End If
         Loop
 
