@@ -26,8 +26,8 @@ Partial Class Additional
         Me.btnCancel = New System.Windows.Forms.Button
         Me.InstallToD = New System.Windows.Forms.CheckBox
         Me.WinXP = New System.Windows.Forms.GroupBox
-        Me.rbnAs = New System.Windows.Forms.RadioButton
-        Me.rbnDo = New System.Windows.Forms.RadioButton
+        Me.rbnNightjar = New System.Windows.Forms.RadioButton
+        Me.rbnIronwolf = New System.Windows.Forms.RadioButton
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -102,8 +102,8 @@ Partial Class Additional
         '
         'WinXP
         '
-        Me.WinXP.Controls.Add(Me.rbnAs)
-        Me.WinXP.Controls.Add(Me.rbnDo)
+        Me.WinXP.Controls.Add(Me.rbnNightjar)
+        Me.WinXP.Controls.Add(Me.rbnIronwolf)
         Me.WinXP.Controls.Add(Me.InstallToD)
         Me.WinXP.Location = New System.Drawing.Point(184, 244)
         Me.WinXP.Name = "WinXP"
@@ -112,27 +112,27 @@ Partial Class Additional
         Me.WinXP.TabStop = False
         Me.WinXP.Text = "Extras:"
         '
-        'rbnAs
+        'rbnNightjar
         '
-        Me.rbnAs.AutoSize = True
-        Me.rbnAs.Location = New System.Drawing.Point(6, 42)
-        Me.rbnAs.Name = "rbnAs"
-        Me.rbnAs.Size = New System.Drawing.Size(152, 17)
-        Me.rbnAs.TabIndex = 4
-        Me.rbnAs.TabStop = True
-        Me.rbnAs.Text = "Install Nightjar's AI Tweak"
-        Me.rbnAs.UseVisualStyleBackColor = True
+        Me.rbnNightjar.AutoSize = True
+        Me.rbnNightjar.Location = New System.Drawing.Point(6, 42)
+        Me.rbnNightjar.Name = "rbnNightjar"
+        Me.rbnNightjar.Size = New System.Drawing.Size(152, 17)
+        Me.rbnNightjar.TabIndex = 4
+        Me.rbnNightjar.TabStop = True
+        Me.rbnNightjar.Text = "Install Nightjar's AI Tweak"
+        Me.rbnNightjar.UseVisualStyleBackColor = True
         '
-        'rbnDo
+        'rbnIronwolf
         '
-        Me.rbnDo.AutoSize = True
-        Me.rbnDo.Location = New System.Drawing.Point(6, 65)
-        Me.rbnDo.Name = "rbnDo"
-        Me.rbnDo.Size = New System.Drawing.Size(156, 17)
-        Me.rbnDo.TabIndex = 3
-        Me.rbnDo.TabStop = True
-        Me.rbnDo.Text = "Install Ironwolf's AI Tweak"
-        Me.rbnDo.UseVisualStyleBackColor = True
+        Me.rbnIronwolf.AutoSize = True
+        Me.rbnIronwolf.Location = New System.Drawing.Point(6, 65)
+        Me.rbnIronwolf.Name = "rbnIronwolf"
+        Me.rbnIronwolf.Size = New System.Drawing.Size(156, 17)
+        Me.rbnIronwolf.TabIndex = 3
+        Me.rbnIronwolf.TabStop = True
+        Me.rbnIronwolf.Text = "Install Ironwolf's AI Tweak"
+        Me.rbnIronwolf.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -341,6 +341,6 @@ Partial Class Additional
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents grpUS As System.Windows.Forms.RadioButton
     Friend WithEvents grpRS As System.Windows.Forms.RadioButton
-    Friend WithEvents rbnAs As System.Windows.Forms.RadioButton
-    Friend WithEvents rbnDo As System.Windows.Forms.RadioButton
+    Friend WithEvents rbnNightjar As System.Windows.Forms.RadioButton
+    Friend WithEvents rbnIronwolf As System.Windows.Forms.RadioButton
 End Class

@@ -130,10 +130,10 @@ Public Class Additional
         End If
     End Sub
 
-    Private Sub rbnAs_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAs.MouseEnter, rbnDo.MouseEnter
-        If sender Is rbnAs Then
+    Private Sub rbnNightjar_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnNightjar.MouseEnter, rbnIronwolf.MouseEnter
+        If sender Is rbnNightjar Then
             lblInfo.Text = "This will install Nightjar's Delta AI tweak."
-        ElseIf sender Is rbnDo Then
+        ElseIf sender Is rbnIronwolf Then
             lblInfo.Text = "This will install Ironwolf's Hard and " & vbNewLine & _
             " Delta AI tweak."
         End If
@@ -142,10 +142,10 @@ Public Class Additional
     ''' <summary>
     ''' The extras are not counted in intCheck, so Next does not wait for them.
     ''' </summary>
-    Private Sub rbnAs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAs.CheckedChanged, rbnDo.CheckedChanged
-        If sender Is rbnAs Then
+    Private Sub rbnNightjar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnNightjar.CheckedChanged, rbnIronwolf.CheckedChanged
+        If sender Is rbnNightjar Then
             InstallWhat.Selection(7) = "nightjar"
-        ElseIf sender Is rbnDo Then
+        ElseIf sender Is rbnIronwolf Then
             InstallWhat.Selection(7) = "ironwolf"
         End If
     End Sub

@@ -129,9 +129,9 @@ Public Class StepsTests
         f.InstallToD.Checked = False
         Assert.Equal("No", InstallWhat.Selection(2))
 
-        f.rbnAs.Checked = True
+        f.rbnNightjar.Checked = True
         Assert.Equal("nightjar", InstallWhat.Selection(7))
-        f.rbnDo.Checked = True
+        f.rbnIronwolf.Checked = True
         Assert.Equal("ironwolf", InstallWhat.Selection(7))
     End Sub
 End Class
