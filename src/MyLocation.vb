@@ -5,7 +5,7 @@ Module MyLocation
     Public strMyLocation As String
 
     ''' <summary>
-    ''' Sets strMyLocation to the assembly's folder with a trailing backslash, e.g.
+    ''' Sets strMyLocation to the assembly's folder with a trailing path separator, e.g.
     ''' "C:\Inst\Triple.exe" gives "C:\Inst\". The result lives only in strMyLocation.
     ''' </summary>
     Public Function GetAppPath() As String
